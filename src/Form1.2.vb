@@ -537,6 +537,25 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Conversione automatica da decimale con segno a esadecimale (int32)
+    ''' </summary>
+    Private Sub txt_TextChanged_signed_dec_to_hex(ByRef srcTextBox As TextBox, ByRef dstTextBox As TextBox)
+        If Not dstTextBox.Focused Then
+            If Not String.IsNullOrEmpty(srcTextBox.Text) Then
+                Try
+                    ' The reverse of the signed converter: negative values give their two's
+                    ' complement. Example: "-2" shows "FFFFFFFE".
+                    dstTextBox.Text = (Hex(CInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
+                Catch ex As Exception
+                    srcTextBox.Text = ""
+                End Try
+            Else
+                dstTextBox.Text = ""
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The checksum boxes only mirror each other and do not trigger a recalculation.
     ''' </summary>
     Private Sub txtCRC_SRDO1_dec_TextChanged(sender As Object, e As EventArgs) Handles txtCRC_SRDO1_dec.TextChanged

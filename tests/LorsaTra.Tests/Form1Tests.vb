@@ -99,6 +99,8 @@ Public Class Form1Tests
             Assert.Equal("4294967295", f.txtSRDO2obj1PlainData_dec.Text)
             Type(f.AI_input_offset_float_hex, "C0200000")
             Assert.Equal("-2.5", f.AI_input_offset_float_dec.Text)
+            Type(f.AI_input_scaling_1_PV_int32_dec, "-2")
+            Assert.Equal("FFFFFFFE", f.AI_input_scaling_1_PV_int32_hex.Text)
         End Using
     End Sub
 #End Region
