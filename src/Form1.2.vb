@@ -427,9 +427,9 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' length is the field width in bits: 8, 16 or 32. Any other value leaves the hex box
-    ''' untouched.
+    ''' untouched. signed reads a 32-bit entry as int32, so "-2" gives "FFFFFFFE".
     ''' </summary>
-    Private Sub txt_TextChanged_dec_to_hex(ByRef srcTextBox As TextBox, ByRef dstTextBox As TextBox, length As Integer)
+    Private Sub txt_TextChanged_dec_to_hex(ByRef srcTextBox As TextBox, ByRef dstTextBox As TextBox, length As Integer, Optional signed As Boolean = False)
 
         ' Skips the update while the partner box has focus. Writing to it here fires its own
         ' handler, which converts back into this box. That echo is blocked only because the box
@@ -446,7 +446,11 @@ Partial Public Class Form1
                         Case 16
                             dstTextBox.Text = (Hex(CUShort(srcTextBox.Text))).ToString().PadLeft(4, "0")
                         Case 32
-                            dstTextBox.Text = (Hex(CUInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
+                            If signed Then
+                                dstTextBox.Text = (Hex(CInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
+                            Else
+                                dstTextBox.Text = (Hex(CUInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
+                            End If
 
                     End Select
 
@@ -527,25 +531,6 @@ Partial Public Class Form1
                     ' Eight-digit values with the top bit set come out negative in two's
                     ' complement. Example: "FFFFFFFE" shows -2, and "7FFFFFFF" shows 2147483647.
                     dstTextBox.Text = Convert.ToInt32(srcTextBox.Text, 16)
-                Catch ex As Exception
-                    srcTextBox.Text = ""
-                End Try
-            Else
-                dstTextBox.Text = ""
-            End If
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Conversione automatica da decimale con segno a esadecimale (int32)
-    ''' </summary>
-    Private Sub txt_TextChanged_signed_dec_to_hex(ByRef srcTextBox As TextBox, ByRef dstTextBox As TextBox)
-        If Not dstTextBox.Focused Then
-            If Not String.IsNullOrEmpty(srcTextBox.Text) Then
-                Try
-                    ' The reverse of the signed converter: negative values give their two's
-                    ' complement. Example: "-2" shows "FFFFFFFE".
-                    dstTextBox.Text = (Hex(CInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
                 Catch ex As Exception
                     srcTextBox.Text = ""
                 End Try

@@ -216,17 +216,17 @@ Partial Public Class Form1
     ''' both together if the controls change.
     ''' </summary>
     Private Sub AI_input_scaling_1_PV_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_1_PV_int32_dec.TextChanged
-        txt_TextChanged_signed_dec_to_hex(AI_input_scaling_1_PV_int32_dec, AI_input_scaling_1_PV_int32_hex)
+        txt_TextChanged_dec_to_hex(AI_input_scaling_1_PV_int32_dec, AI_input_scaling_1_PV_int32_hex, 32, True)
         calcolaCRC_Application()
     End Sub
 
     Private Sub AI_input_scaling_2_PV_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_2_PV_int32_dec.TextChanged
-        txt_TextChanged_signed_dec_to_hex(AI_input_scaling_2_PV_int32_dec, AI_input_scaling_2_PV_int32_hex)
+        txt_TextChanged_dec_to_hex(AI_input_scaling_2_PV_int32_dec, AI_input_scaling_2_PV_int32_hex, 32, True)
         calcolaCRC_Application()
     End Sub
 
     Private Sub AI_input_offset_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_offset_int32_dec.TextChanged
-        txt_TextChanged_signed_dec_to_hex(AI_input_offset_int32_dec, AI_input_offset_int32_hex)
+        txt_TextChanged_dec_to_hex(AI_input_offset_int32_dec, AI_input_offset_int32_hex, 32, True)
         calcolaCRC_Application()
     End Sub
     Private Sub AI_ADC_sample_rate_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_ADC_sample_rate_hex.TextChanged
@@ -297,8 +297,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The hex side of the int32 scaling and offset fields goes through the signed converter, while
-    ''' the other integer fields use the plain hex_to_dec. The decimal side of these fields goes
-    ''' through the signed dec_to_hex, so negative values mirror both ways.
+    ''' the other integer fields use the plain hex_to_dec. The decimal side of these fields calls
+    ''' dec_to_hex with width 32 and signed, so negative values mirror both ways.
     ''' </summary>
     Private Sub AI_input_scaling_1_PV_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_1_PV_int32_hex.TextChanged
         txt_TextChanged_hex_to_signed_dec(AI_input_scaling_1_PV_int32_hex, AI_input_scaling_1_PV_int32_dec)
