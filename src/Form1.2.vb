@@ -435,7 +435,9 @@ Partial Public Class Form1
         ' handler, which converts back into this box. That echo is blocked only because the box
         ' the user is typing in is the focused one, so the user's text is not overwritten.
         If Not dstTextBox.Focused Then
-            If Not String.IsNullOrEmpty(srcTextBox.Text) Then
+            ' A lone minus sign in a signed box is a value being typed: it blanks the partner
+            ' like an empty entry instead of being cleared.
+            If Not String.IsNullOrEmpty(srcTextBox.Text) AndAlso Not (signed AndAlso srcTextBox.Text = "-") Then
                 Try
                     Select Case length
                         Case 8
@@ -469,7 +471,8 @@ Partial Public Class Form1
     Private Sub txt_TextChanged_decFloat_to_hex(ByRef srcTextBox As TextBox, ByRef dstTextBox As TextBox, length As Integer)
 
         If Not dstTextBox.Focused Then
-            If Not String.IsNullOrEmpty(srcTextBox.Text) Then
+            ' As in the signed integer boxes, a lone minus sign blanks the partner and stays.
+            If Not String.IsNullOrEmpty(srcTextBox.Text) AndAlso srcTextBox.Text <> "-" Then
                 Try
                     ' The text is parsed as Single using the current culture, then its four bytes
                     ' are reread as UInt32 to expose the IEEE 754 bits. GetBytes and ToUInt32 use

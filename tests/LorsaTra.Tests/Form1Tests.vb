@@ -21,7 +21,8 @@ Public Class Form1Tests
     End Function
 
     ''' <summary>
-    ''' Brings the box's tab forward and gives it focus, as a user clicking into it, then types.
+    ''' Brings the box's tab forward and gives it focus, as a user clicking into it, then types over
+    ''' its text one key at a time.
     ''' </summary>
     Private Shared Sub Type(box As TextBox, text As String)
         Dim page As Control = box.Parent
@@ -30,7 +31,10 @@ Public Class Form1Tests
         End While
         CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
         Assert.True(box.Focus())
-        box.Text = text
+        box.Text = text.Substring(0, Math.Min(1, text.Length))
+        For Each key As Char In text.Substring(Math.Min(1, text.Length))
+            box.Text &= key
+        Next
     End Sub
 #End Region
 
@@ -99,6 +103,8 @@ Public Class Form1Tests
             Assert.Equal("4294967295", f.txtSRDO2obj1PlainData_dec.Text)
             Type(f.AI_input_offset_float_hex, "C0200000")
             Assert.Equal("-2.5", f.AI_input_offset_float_dec.Text)
+            Type(f.AI_input_scaling_2_PV_float_dec, "-2.5")
+            Assert.Equal("C0200000", f.AI_input_scaling_2_PV_float_hex.Text)
             Type(f.AI_input_scaling_1_PV_int32_dec, "-2")
             Assert.Equal("FFFFFFFE", f.AI_input_scaling_1_PV_int32_hex.Text)
         End Using
