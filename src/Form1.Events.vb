@@ -211,21 +211,17 @@ Partial Public Class Form1
         calcolaCRC_Application()
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause ties this method to the _int32_dec box; the method name does not. Rename
-    ''' both together if the controls change.
-    ''' </summary>
-    Private Sub AI_input_scaling_1_PV_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_1_PV_int32_dec.TextChanged
+    Private Sub AI_input_scaling_1_PV_int32_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_1_PV_int32_dec.TextChanged
         txt_TextChanged_dec_to_hex(AI_input_scaling_1_PV_int32_dec, AI_input_scaling_1_PV_int32_hex, 32, True)
         calcolaCRC_Application()
     End Sub
 
-    Private Sub AI_input_scaling_2_PV_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_2_PV_int32_dec.TextChanged
+    Private Sub AI_input_scaling_2_PV_int32_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_2_PV_int32_dec.TextChanged
         txt_TextChanged_dec_to_hex(AI_input_scaling_2_PV_int32_dec, AI_input_scaling_2_PV_int32_hex, 32, True)
         calcolaCRC_Application()
     End Sub
 
-    Private Sub AI_input_offset_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_offset_int32_dec.TextChanged
+    Private Sub AI_input_offset_int32_dec_TextChanged(sender As Object, e As EventArgs) Handles AI_input_offset_int32_dec.TextChanged
         txt_TextChanged_dec_to_hex(AI_input_offset_int32_dec, AI_input_offset_int32_hex, 32, True)
         calcolaCRC_Application()
     End Sub
@@ -300,18 +296,18 @@ Partial Public Class Form1
     ''' the other integer fields use the plain hex_to_dec. The decimal side of these fields calls
     ''' dec_to_hex with width 32 and signed, so negative values mirror both ways.
     ''' </summary>
-    Private Sub AI_input_scaling_1_PV_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_1_PV_int32_hex.TextChanged
+    Private Sub AI_input_scaling_1_PV_int32_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_1_PV_int32_hex.TextChanged
         txt_TextChanged_hex_to_signed_dec(AI_input_scaling_1_PV_int32_hex, AI_input_scaling_1_PV_int32_dec)
         calcolaCRC_Application()
     End Sub
 
-    Private Sub AI_input_scaling_2_PV_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_2_PV_int32_hex.TextChanged
+    Private Sub AI_input_scaling_2_PV_int32_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_scaling_2_PV_int32_hex.TextChanged
         txt_TextChanged_hex_to_signed_dec(AI_input_scaling_2_PV_int32_hex, AI_input_scaling_2_PV_int32_dec)
         calcolaCRC_Application()
     End Sub
 
 
-    Private Sub AI_input_offset_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_offset_int32_hex.TextChanged
+    Private Sub AI_input_offset_int32_hex_TextChanged(sender As Object, e As EventArgs) Handles AI_input_offset_int32_hex.TextChanged
         txt_TextChanged_hex_to_signed_dec(AI_input_offset_int32_hex, AI_input_offset_int32_dec)
         calcolaCRC_Application()
     End Sub
