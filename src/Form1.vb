@@ -10,10 +10,10 @@ Partial Public Class Form1
 #Region " CRC_CCITT "
     ''' <summary>
     ''' One MSB-first step of a table-driven CRC-CCITT. It folds a single byte into the running crc
-    ''' and returns the new value boxed as Object, so callers must convert it back to UInt16.
+    ''' and returns the new value.
     ''' Example: crc 0 and value 1 give tmp 1, so the result is table entry 1, &amp;H1021.
     ''' </summary>
-    Private Function srdoCrcCalc(ByVal crc As UInt16, ByVal value As Byte) As Object
+    Private Function srdoCrcCalc(ByVal crc As UInt16, ByVal value As Byte) As UInt16
         ' The table has 256 entries, one for each possible byte value, so any index from 0 to 255
         ' is valid. Changing a single entry silently changes every checksum computed with it.
         Dim CRC_CCITT_table As UInt16() = {&H0, &H1021, &H2042, &H3063, &H4084, &H50A5, &H60C6, &H70E7, _
@@ -49,7 +49,6 @@ Partial Public Class Form1
                        &HEF1F, &HFF3E, &HCF5D, &HDF7C, &HAF9B, &HBFBA, &H8FD9, &H9FF8, _
                        &H6E17, &H7E36, &H4E55, &H5E74, &H2E93, &H3EB2, &HED1, &H1EF0}
         Dim tmp As UInt16
-        Dim byteValue As UInt16
 
         ' The following test values have been used in debugging:
         ' dosimeter data
@@ -63,12 +62,9 @@ Partial Public Class Form1
         ' Byte 20..23: 00000000     0000 0000 0000 0000 0000 0000 0000 0000B (Object 2 Plain Data)
         ' Byte 24..27: FFFFFFFF     1111 1111 1111 1111 1111 1111 1111 1111B (Object 2 Inverted Data)
 
-        byteValue = value
-        ' The value is already a Byte, so the mask keeps it in 0..255 and leaves it unchanged.
-        byteValue = byteValue And &HFF
         ' The top byte of crc (at most &HFF) XORed with a byte is still at most &HFF, so tmp can
         ' never index past the end of the table.
-        tmp = (crc >> 8) Xor byteValue
+        tmp = (crc >> 8) Xor value
         ' The low byte moves into the high byte, and the result is at most &HFFFF, so it fits
         ' UInt16 without overflow. The shift must come before the XOR with the table entry.
         crc = ((crc And &HFF) << 8) Xor CRC_CCITT_table(tmp)
