@@ -182,8 +182,7 @@ Partial Public Class Form1
         Dim AI_input_offset_int32 As Int32
 
         Dim input_field_error As Boolean = False
-        ' Declared UInt32, but it only ever holds the 16-bit checksum.
-        Dim crc16 As UInt32 = 0
+        Dim crc16 As UInt16 = 0
 
         Dim parameterIsLoaded As Boolean
 
@@ -444,14 +443,14 @@ Partial Public Class Form1
                             ' CByte, CUShort and CUInt throw on non-numeric text or values beyond
                             ' the width, which lands in the Catch. Examples: "255" with 8 gives
                             ' "FF", and "10" with 16 gives "000A".
-                            dstTextBox.Text = (Hex(CByte(srcTextBox.Text))).ToString().PadLeft(2, "0")
+                            dstTextBox.Text = Hex(CByte(srcTextBox.Text)).PadLeft(2, "0")
                         Case 16
-                            dstTextBox.Text = (Hex(CUShort(srcTextBox.Text))).ToString().PadLeft(4, "0")
+                            dstTextBox.Text = Hex(CUShort(srcTextBox.Text)).PadLeft(4, "0")
                         Case 32
                             If signed Then
-                                dstTextBox.Text = (Hex(CInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
+                                dstTextBox.Text = Hex(CInt(srcTextBox.Text)).PadLeft(8, "0")
                             Else
-                                dstTextBox.Text = (Hex(CUInt(srcTextBox.Text))).ToString().PadLeft(8, "0")
+                                dstTextBox.Text = Hex(CUInt(srcTextBox.Text)).PadLeft(8, "0")
                             End If
 
                     End Select
@@ -478,7 +477,7 @@ Partial Public Class Form1
                     ' are reread as UInt32 to expose the IEEE 754 bits. GetBytes and ToUInt32 use
                     ' the same byte order, so the bit pattern survives. Example: "1" gives
                     ' "3F800000" and "-2.5" gives "C0200000"; length / 4 gives 8 digits for 32.
-                    dstTextBox.Text = (Hex(BitConverter.ToUInt32(BitConverter.GetBytes(CType(srcTextBox.Text, Single)), 0))).ToString().PadLeft(length / 4, "0")
+                    dstTextBox.Text = Hex(BitConverter.ToUInt32(BitConverter.GetBytes(CType(srcTextBox.Text, Single)), 0)).PadLeft(length / 4, "0")
                 Catch ex As Exception
                     srcTextBox.Text = ""
                 End Try

@@ -96,7 +96,7 @@ Partial Public Class Form1
         Dim obj2_inverted_data As UInt32
 
         ' This zero is never shown; on a parse error the output box is cleared instead.
-        Dim crc_result As UInt32 = 0
+        Dim crc_result As UInt16 = 0
         Dim crc_ok As Boolean
 
         Dim text_information_direction As String
