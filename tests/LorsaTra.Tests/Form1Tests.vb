@@ -38,7 +38,7 @@ Public Class Form1Tests
     End Sub
 #End Region
 
-#Region " Jobs "
+#Region " Start, signatures and mirroring "
     <Fact>
     Public Sub Start_ProgramKeepsRunningWithItsWindow()
         Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LorsaTra.exe")
