@@ -19,7 +19,7 @@ Partial Class Form1
     Friend WithEvents txtSRDO1obj1PlainData_dec As System.Windows.Forms.TextBox
     Friend WithEvents txtCRC_SRDO1_hex As System.Windows.Forms.TextBox
     Friend WithEvents txtCRC_SRDO1_dec As System.Windows.Forms.TextBox
-    Friend WithEvents txtSRDO1HighestSubIndexSupported As System.Windows.Forms.Label
+    Friend WithEvents lblSRDO1HighestSubIndexSupported As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents txtSRDO1obj2InvertedData_dec As System.Windows.Forms.TextBox

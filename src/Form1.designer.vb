@@ -53,7 +53,7 @@ Partial Class Form1
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txtSRDO1obj2InvertedData_dec = New System.Windows.Forms.TextBox()
         Me.txtSRDO1obj2PlainData_dec = New System.Windows.Forms.TextBox()
-        Me.txtSRDO1HighestSubIndexSupported = New System.Windows.Forms.Label()
+        Me.lblSRDO1HighestSubIndexSupported = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.txtSRDO1obj1InvertedData_dec = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -455,7 +455,7 @@ Partial Class Form1
         Me.GroupBox2.Controls.Add(Me.Label8)
         Me.GroupBox2.Controls.Add(Me.txtSRDO1obj2InvertedData_dec)
         Me.GroupBox2.Controls.Add(Me.txtSRDO1obj2PlainData_dec)
-        Me.GroupBox2.Controls.Add(Me.txtSRDO1HighestSubIndexSupported)
+        Me.GroupBox2.Controls.Add(Me.lblSRDO1HighestSubIndexSupported)
         Me.GroupBox2.Controls.Add(Me.Label7)
         Me.GroupBox2.Controls.Add(Me.txtSRDO1obj1InvertedData_dec)
         Me.GroupBox2.Controls.Add(Me.Label6)
@@ -635,14 +635,14 @@ Partial Class Form1
         Me.txtSRDO1obj2PlainData_dec.Size = New System.Drawing.Size(71, 20)
         Me.txtSRDO1obj2PlainData_dec.TabIndex = 6
         '
-        'txtSRDO1HighestSubIndexSupported
+        'lblSRDO1HighestSubIndexSupported
         '
-        Me.txtSRDO1HighestSubIndexSupported.AutoSize = True
-        Me.txtSRDO1HighestSubIndexSupported.Location = New System.Drawing.Point(231, 77)
-        Me.txtSRDO1HighestSubIndexSupported.Name = "txtSRDO1HighestSubIndexSupported"
-        Me.txtSRDO1HighestSubIndexSupported.Size = New System.Drawing.Size(141, 13)
-        Me.txtSRDO1HighestSubIndexSupported.TabIndex = 5
-        Me.txtSRDO1HighestSubIndexSupported.Text = "Highest sub-index supported"
+        Me.lblSRDO1HighestSubIndexSupported.AutoSize = True
+        Me.lblSRDO1HighestSubIndexSupported.Location = New System.Drawing.Point(231, 77)
+        Me.lblSRDO1HighestSubIndexSupported.Name = "lblSRDO1HighestSubIndexSupported"
+        Me.lblSRDO1HighestSubIndexSupported.Size = New System.Drawing.Size(141, 13)
+        Me.lblSRDO1HighestSubIndexSupported.TabIndex = 5
+        Me.lblSRDO1HighestSubIndexSupported.Text = "Highest sub-index supported"
         '
         'Label7
         '
